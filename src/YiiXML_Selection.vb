@@ -614,6 +614,18 @@ Public Class OrderOrderItemItemInfoItemDeliveryLocationsItemDelDate
     End Property
 End Class
 
+<System.Serializable(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.42"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True)>  _
+Public Enum OrderOrderItemItemInfoItemDeliveryLocationsItemDelDateDelDateType
+    
+    Requested
+    
+    Earliest
+    
+    Latest
+End Enum
+
 ''' <summary>
 ''' Exactly one details element and one amount element per ItemTaxes. Neither is a list, and each is
 ''' omitted while Nothing.
