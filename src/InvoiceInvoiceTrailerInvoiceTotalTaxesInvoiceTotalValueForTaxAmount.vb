@@ -36,8 +36,8 @@ Public Class InvoiceInvoiceTrailerInvoiceTotalTaxesInvoiceTotalValueForTaxAmount
 
     ''' <summary>
     ''' Written with invariant culture and the scale kept, so 1500.00 comes out as "1500.00". Text
-    ''' that is not a valid decimal, including an empty element, makes Deserialize throw
-    ''' InvalidOperationException.
+    ''' that is not a valid decimal makes Deserialize throw InvalidOperationException, but an empty
+    ''' element reads as 0.
     ''' </summary>
     <XmlTextAttribute()>
     Public Property Value() As Decimal

@@ -33,8 +33,8 @@ Public Class InvoiceItemInfoItemBonusChargesItemBonusChargeTaxesItemBonusChargeT
 
     ''' <summary>
     ''' Written with invariant culture and the scale kept, so 1234.50 appears as "1234.50" with a
-    ''' dot on any locale. Empty or non-decimal text makes Deserialize throw
-    ''' InvalidOperationException.
+    ''' dot on any locale. Non-decimal text makes Deserialize throw InvalidOperationException, but an
+    ''' empty element reads as 0.
     ''' </summary>
     <XmlTextAttribute()>
     Public Property Value() As Decimal

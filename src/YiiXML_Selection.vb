@@ -111,9 +111,9 @@ Public Class OrderOrderItemItemInfoItemPackagingItemPackageItemPackageInfo
     
     ''' <summary>
     ''' The element text is read as an XML decimal, so it must use a dot as separator whatever the
-    ''' machine culture. For example "24.5" reads as 24.5D, but "24,5" or an empty element makes the
-    ''' whole read fail. There is no matching Specified flag, so this is always written, as 0 when
-    ''' never set.
+    ''' machine culture. For example "24.5" reads as 24.5D, but "24,5" makes the whole read fail, and
+    ''' an empty element reads as 0. There is no matching Specified flag, so this is always written,
+    ''' as 0 when never set.
     ''' </summary>
     <System.Xml.Serialization.XmlTextAttribute()>  _
     Public Property Value() As Decimal
@@ -559,7 +559,7 @@ Public Class OrderOrderItemItemInfoItemDeliveryLocationsItemDelQuantity
     
     ''' <summary>
     ''' Read and written as an XML decimal, like the package value: a dot separator only, and an
-    ''' empty element fails the read. An unset quantity is still written as 0, because a value type
+    ''' empty element reads as 0. An unset quantity is still written as 0, because a value type
     ''' has no "absent" state here.
     ''' </summary>
     <System.Xml.Serialization.XmlTextAttribute()>  _
